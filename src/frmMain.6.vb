@@ -83,8 +83,9 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub mniCubeView_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mniCubeView.Click
-        ' Widening the form uncovers the all-faces view. 352 in mniViewClose_Click hides it again.
-        Width = 832
+        ' Widening the form uncovers the all-faces view, up to btnViewClose (832 unscaled).
+        ' mniViewClose_Click narrows it to btnCubeView (352) again. Both follow the form's scaling.
+        Width = btnViewClose.Right + 16
         mniViewClose.Enabled = True
         btnViewClose.Enabled = True
         mniCubeView.Enabled = False
@@ -92,7 +93,7 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub mniViewClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mniViewClose.Click
-        Width = 352
+        Width = btnCubeView.Right + 16
         mniViewClose.Enabled = False
         btnViewClose.Enabled = False
         mniCubeView.Enabled = True

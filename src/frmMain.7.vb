@@ -214,7 +214,7 @@ Partial Public Class frmMain
         btnCubeView.Enabled = False                     ' ボタン使用不可に
         btnViewClose.Enabled = False                    ' ボタン使用不可に
         Me.Text = "2DRubik'sCube"                       ' Formのタイトル設定
-        Me.Width = 352                                  ' Formの幅を設定
+        Me.Width = btnCubeView.Right + 16               ' Formの幅を設定
         mblnPlayingGame = False                         ' 遊んでいるフラグをリセット
         gblnContinue = True                             ' 遊び続けるフラグをリセット
         gintClearTime = 0                               ' クリアタイムをリセット

@@ -12,7 +12,7 @@ Public Class JobTests
         Answer(AddressOf frmMain.Main,
                Sub(d)
                    Dim f As frmMain = CType(d, frmMain)
-                   board3 = f.btnUpCube3.Visible AndAlso f.btnLeftTop3.Visible AndAlso f.lblUnderRightMain3.Visible
+                   board3 = f.btnUpCube3.Visible AndAlso f.btnLeftTop3.Visible AndAlso f.lblUnderRightMain3.Visible AndAlso f.btnRightCube3.Right <= f.ClientSize.Width
                    board2 = f.btnUpCube2.Visible OrElse f.lblTopLeftMain2.Visible
                    Later(d, AddressOf f.Close)
                End Sub,
@@ -84,18 +84,20 @@ Public Class JobTests
     <Fact>
     Public Sub Job04_CubeViewWidensTheFormToAllSixFacesAndNarrowsIt()
         Dim f As frmMain = Open(Of frmMain)()
+        Dim wide As Func(Of Boolean) = Function() f.lblUnderRightBack3.Right <= f.ClientSize.Width
+        Dim narrow As Func(Of Boolean) = Function() f.btnRightCube3.Right <= f.ClientSize.Width AndAlso f.lblTopLeftLeft3.Left >= f.ClientSize.Width
+        Assert.True(narrow())
         f.mniNewGame.PerformClick()
         f.btnCubeView.PerformClick()
-        Assert.Equal(832, f.Width)
-        Assert.True(f.lblUnderRightBack3.Right <= f.ClientSize.Width)
-        f.btnViewClose.PerformClick()
-        Assert.Equal(352, f.Width)
-        Assert.True(f.lblTopLeftLeft3.Left >= f.ClientSize.Width)
-        f.mniCubeView.PerformClick()
-        Assert.Equal(832, f.Width)
+        Assert.True(wide())
         Assert.False(f.btnCubeView.Enabled)
+        f.btnViewClose.PerformClick()
+        Assert.True(narrow())
+        f.mniCubeView.PerformClick()
+        Assert.True(wide())
         f.mniViewClose.PerformClick()
-        Assert.Equal(352, f.Width)
+        Assert.True(narrow())
+        Assert.True(f.btnCubeView.Enabled)
     End Sub
 
     <Fact>
