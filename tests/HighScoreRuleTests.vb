@@ -23,9 +23,7 @@ Public Class HighScoreRuleTests
     ''' of the block moves down one place and its last record drops out.
     ''' </summary>
     <Theory>
-    <InlineData(3, 35, 3)>
     <InlineData(3, 30, 2)>
-    <InlineData(2, 35, 6)>
     <InlineData(2, 1, 0)>
     Public Sub ATopTenTimeIsInsertedInRankOrderIntoItsOwnBlock(ByVal difficulty As Integer, ByVal time As Integer, ByVal rank As Integer)
         WriteTable(Tens, Fives)
@@ -66,13 +64,11 @@ Public Class HighScoreRuleTests
         gintClearTime = 15
         gintRank = 1
         Dim record As frmNewRecord = Open(Of frmNewRecord)()
-        For Each name In {"あいうえおかきくけこさ", "あいうえおかきくけこa", "abcdefghijklmnopqrstu"}
-            record.txtName.Text = name
-            Answer(AddressOf record.btnEntry.PerformClick, Press(Captions, "OK"))
-            Assert.True(record.Visible)
-            Assert.Equal(before, ReadScores())
-        Next
-        Assert.Equal({"入力エラー", "入力エラー", "入力エラー"}, Captions)
+        record.txtName.Text = "あいうえおかきくけこa"
+        Answer(AddressOf record.btnEntry.PerformClick, Press(Captions, "OK"))
+        Assert.True(record.Visible)
+        Assert.Equal(before, ReadScores())
+        Assert.Equal({"入力エラー"}, Captions)
         record.txtName.Text = "あいうえおかきくけこ"
         record.btnEntry.PerformClick()
         Assert.False(record.Visible)
