@@ -41,6 +41,15 @@ Public MustInherit Class GameFolder
         Return GetType(frmMain).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
     End Function
 
+    ''' <summary>Types the name into frmNewRecord and registers it.</summary>
+    Protected Shared Function EnterName(ByVal name As String) As Action(Of Form)
+        Return Sub(d)
+                   Dim record As frmNewRecord = CType(d, frmNewRecord)
+                   record.txtName.Text = name
+                   Later(d, AddressOf record.btnEntry.PerformClick)
+               End Sub
+    End Function
+
     ''' <summary>The colours (ToArgb) of one face's labels on frmMain, by row and column.</summary>
     Protected Shared Function Face(ByVal f As frmMain, ByVal side As String, ByVal size As Integer) As Integer(,)
         Dim names() As String = If(size = 3, {"Top", "Center", "Under"}, {"Top", "Under"})

@@ -9,12 +9,7 @@ Public Class HighScoreRuleTests
     Private Sub Clear(ByVal time As Integer, ByVal name As String)
         gintClearTime = time
         Dim congratulate As Action(Of Form) = Sub(d) Later(d, AddressOf CType(d, frmCongratulation).btnNo.PerformClick)
-        Dim enter As Action(Of Form) = Sub(d)
-                                           Dim record As frmNewRecord = CType(d, frmNewRecord)
-                                           record.txtName.Text = name
-                                           Later(d, AddressOf record.btnEntry.PerformClick)
-                                       End Sub
-        Dim handlers() As Action(Of Form) = If(name Is Nothing, {congratulate}, {enter, congratulate})
+        Dim handlers() As Action(Of Form) = If(name Is Nothing, {congratulate}, {EnterName(name), congratulate})
         Answer(Sub() Call New frmCongratulation().ShowDialog(), handlers)
     End Sub
 

@@ -115,11 +115,7 @@ Public Class JobTests
         Dim red As New List(Of String)
         Dim congratulation As frmCongratulation = Nothing
         Answer(AddressOf f.btnUpLeft3.PerformClick,
-               Sub(d)
-                   Dim record As frmNewRecord = CType(d, frmNewRecord)
-                   record.txtName.Text = "テスト"
-                   Later(d, AddressOf record.btnEntry.PerformClick)
-               End Sub,
+               EnterName("テスト"),
                Sub(d)
                    congratulation = CType(d, frmCongratulation)
                    clearTime = congratulation.lblClearTime.Text
@@ -211,11 +207,7 @@ Public Class JobTests
         cube.SpinHorizonRight(1)
         gintClearTime = 12
         Answer(AddressOf f.btnLeftUnder2.PerformClick,
-               Sub(d)
-                   Dim record As frmNewRecord = CType(d, frmNewRecord)
-                   record.txtName.Text = "Easy"
-                   Later(d, AddressOf record.btnEntry.PerformClick)
-               End Sub,
+               EnterName("Easy"),
                Sub(d) Later(d, AddressOf CType(d, frmCongratulation).btnYes.PerformClick))
         Assert.Equal({"E0 5", "E1 10", "Easy 12", "E2 15"}, ReadScores().Skip(10).Take(4))
         Assert.Equal(Tens.Select(Function(t, i) "N" & i & " " & t), ReadScores().Take(10))
