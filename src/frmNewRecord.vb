@@ -60,9 +60,9 @@ Public Class frmNewRecord
                 FileGet(intfile, intTime(intCnt))                       ' ファイルから読み込み
             Next
             FileClose(intfile)                                          ' ファイルを閉じる
-            ' Padding makes every stored name exactly 20 bytes, matching the width read back
-            ' above.
-            Do Until getStrBytes(txtName.Text) = 20                     ' バイト数が20になるまでスペースで桁埋め
+            ' Padding makes every stored name exactly 20 bytes in the ANSI code page that FilePut
+            ' writes, matching the width read back above. There a half-width kana takes one byte.
+            Do Until System.Text.Encoding.GetEncoding(System.Globalization.CultureInfo.CurrentCulture.TextInfo.ANSICodePage).GetByteCount(txtName.Text) = 20 ' バイト数が20になるまでスペースで桁埋め
                 txtName.Text &= " "
             Loop
             If gintDifficulty = 3 Then                                  ' 難易度３だったら

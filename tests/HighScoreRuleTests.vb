@@ -15,19 +15,21 @@ Public Class HighScoreRuleTests
 
     ''' <summary>
     ''' A time ranks below every shorter time of its own block and above an equal one; the rest
-    ''' of the block moves down one place and its last record drops out.
+    ''' of the block moves down one place and its last record drops out. A name in half-width
+    ''' kana, one byte each in the file, still leaves the records behind it in place.
     ''' </summary>
     <Theory>
-    <InlineData(3, 30, 2)>
-    <InlineData(2, 1, 0)>
-    Public Sub ATopTenTimeIsInsertedInRankOrderIntoItsOwnBlock(ByVal difficulty As Integer, ByVal time As Integer, ByVal rank As Integer)
+    <InlineData(3, 30, 2, "New")>
+    <InlineData(2, 1, 0, "New")>
+    <InlineData(3, 30, 2, "ﾃｽﾄ")>
+    Public Sub ATopTenTimeIsInsertedInRankOrderIntoItsOwnBlock(ByVal difficulty As Integer, ByVal time As Integer, ByVal rank As Integer, ByVal name As String)
         WriteTable(Tens, Fives)
         Dim expected As List(Of String) = ReadScores()
         Dim first As Integer = If(difficulty = 3, 0, 10)
-        expected.Insert(first + rank, "New " & time)
+        expected.Insert(first + rank, name & " " & time)
         expected.RemoveAt(first + 10)
         gintDifficulty = difficulty
-        Clear(time, "New")
+        Clear(time, name)
         Assert.Equal(expected, ReadScores())
     End Sub
 
