@@ -122,7 +122,7 @@ Public Class frmHighScore
     End Sub
 
     Private Sub ReadHighScore()
-        Dim intFileNameNum As Integer = 0        'ファイル番号。
+        Dim intFileNum As Integer = 0        'ファイル番号。
 
         '文字バッファの初期化。
         '<処理概要>
@@ -136,21 +136,21 @@ Public Class frmHighScore
         Next
 
         'ファイル番号の取得。
-        intFileNameNum = FreeFile()
+        intFileNum = FreeFile()
 
         'ハイスコアのファイルをオープンする。
         Try
-            FileOpen(intFileNameNum, "highscore.dat", OpenMode.Binary, OpenAccess.Read, OpenShare.Default)
+            FileOpen(intFileNum, "highscore.dat", OpenMode.Binary, OpenAccess.Read, OpenShare.Default)
             ' Records are read as 20 name and score pairs in this order: slots 0 to 9 hold normal
             ' and 10 to 19 hold easy. The file written by gFormatHighScore must use the same
             ' layout.
             For i = 0 To 19
-                FileGet(intFileNameNum, mstrName(i))
-                FileGet(intFileNameNum, mintScore(i))
+                FileGet(intFileNum, mstrName(i))
+                FileGet(intFileNum, mintScore(i))
             Next
-            FileClose(intFileNameNum)
+            FileClose(intFileNum)
         Catch objException As Exception
-            FileClose(intFileNameNum)
+            FileClose(intFileNum)
 
             ' On any open or read failure, the file is reinitialised and read again from the
             ' start.
@@ -162,7 +162,6 @@ Public Class frmHighScore
 
     Private Sub DspHighScore()
         'ローカル変数。
-        Dim intFileNameNum As Integer = 0        'ファイル番号。
         Dim intScoreAxis As Integer              'スコア読み込み開始位置。
         Dim i As Integer                            'カウンタ変数。
         Dim intMinute As Integer                    '表示する名前の位置決定に使われる。
@@ -211,9 +210,6 @@ Public Class frmHighScore
         'Call ReadHighScore();  'ハイスコアの設定を読み込む。frmHighScore
         '</モジュール相関図>
         Call ReadHighScore()
-
-        'ファイル番号の取得。
-        intFileNameNum = FreeFile()
 
         'ハイスコアの表示。
         '<処理概要>

@@ -135,8 +135,6 @@ Partial Public Class frmMain
 
     Private Sub mniHowTo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mniHowTo.Click
         Try
-            Dim intFile As Integer
-            intFile = FreeFile()
             ' Any exception thrown by Shell, such as hh.exe not being found, ends up in the Catch
             ' below.
             Shell("hh.exe 2DRubik.chm", AppWinStyle.NormalFocus)
