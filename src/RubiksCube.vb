@@ -33,108 +33,108 @@ Module RubiksCube
 
         ''' <summary>
         ''' Turns one column upward: front goes to top, top to back, back to under, under to front.
-        ''' colomn must be 0 to 2 or the array access throws.
+        ''' column must be 0 to 2 or the array access throws.
         ''' </summary>
-        Public Sub SpinVerticalUp(ByVal colomn As Integer)
+        Public Sub SpinVerticalUp(ByVal column As Integer)
             Dim col As System.Drawing.Color
             ' The twelve ring stickers move as three 4-cycles; col holds the first value because
             ' it is overwritten before the cycle's last line reads it.
-            col = Cube(0, 0, colomn).FieldTop
-            Cube(0, 0, colomn).FieldTop = Cube(0, 2, colomn).FieldFront
-            Cube(0, 2, colomn).FieldFront = Cube(2, 2, colomn).FieldUnder
-            Cube(2, 2, colomn).FieldUnder = Cube(2, 0, colomn).FieldBack
-            Cube(2, 0, colomn).FieldBack = col
+            col = Cube(0, 0, column).FieldTop
+            Cube(0, 0, column).FieldTop = Cube(0, 2, column).FieldFront
+            Cube(0, 2, column).FieldFront = Cube(2, 2, column).FieldUnder
+            Cube(2, 2, column).FieldUnder = Cube(2, 0, column).FieldBack
+            Cube(2, 0, column).FieldBack = col
 
-            col = Cube(1, 0, colomn).FieldTop
-            Cube(1, 0, colomn).FieldTop = Cube(0, 1, colomn).FieldFront
-            Cube(0, 1, colomn).FieldFront = Cube(1, 2, colomn).FieldUnder
-            Cube(1, 2, colomn).FieldUnder = Cube(2, 1, colomn).FieldBack
-            Cube(2, 1, colomn).FieldBack = col
+            col = Cube(1, 0, column).FieldTop
+            Cube(1, 0, column).FieldTop = Cube(0, 1, column).FieldFront
+            Cube(0, 1, column).FieldFront = Cube(1, 2, column).FieldUnder
+            Cube(1, 2, column).FieldUnder = Cube(2, 1, column).FieldBack
+            Cube(2, 1, column).FieldBack = col
 
-            col = Cube(2, 0, colomn).FieldTop
-            Cube(2, 0, colomn).FieldTop = Cube(0, 0, colomn).FieldFront
-            Cube(0, 0, colomn).FieldFront = Cube(0, 2, colomn).FieldUnder
-            Cube(0, 2, colomn).FieldUnder = Cube(2, 2, colomn).FieldBack
-            Cube(2, 2, colomn).FieldBack = col
+            col = Cube(2, 0, column).FieldTop
+            Cube(2, 0, column).FieldTop = Cube(0, 0, column).FieldFront
+            Cube(0, 0, column).FieldFront = Cube(0, 2, column).FieldUnder
+            Cube(0, 2, column).FieldUnder = Cube(2, 2, column).FieldBack
+            Cube(2, 2, column).FieldBack = col
 
             ' Left and right stickers rotate in their own plane, corners then edges, and the
             ' centre (1,1) stays. Every column does this, though only column 0's left and column
             ' 2's right are on the surface.
-            col = Cube(0, 0, colomn).FieldLeft
-            Cube(0, 0, colomn).FieldLeft = Cube(0, 2, colomn).FieldLeft
-            Cube(0, 2, colomn).FieldLeft = Cube(2, 2, colomn).FieldLeft
-            Cube(2, 2, colomn).FieldLeft = Cube(2, 0, colomn).FieldLeft
-            Cube(2, 0, colomn).FieldLeft = col
+            col = Cube(0, 0, column).FieldLeft
+            Cube(0, 0, column).FieldLeft = Cube(0, 2, column).FieldLeft
+            Cube(0, 2, column).FieldLeft = Cube(2, 2, column).FieldLeft
+            Cube(2, 2, column).FieldLeft = Cube(2, 0, column).FieldLeft
+            Cube(2, 0, column).FieldLeft = col
 
-            col = Cube(0, 1, colomn).FieldLeft
-            Cube(0, 1, colomn).FieldLeft = Cube(1, 2, colomn).FieldLeft
-            Cube(1, 2, colomn).FieldLeft = Cube(2, 1, colomn).FieldLeft
-            Cube(2, 1, colomn).FieldLeft = Cube(1, 0, colomn).FieldLeft
-            Cube(1, 0, colomn).FieldLeft = col
+            col = Cube(0, 1, column).FieldLeft
+            Cube(0, 1, column).FieldLeft = Cube(1, 2, column).FieldLeft
+            Cube(1, 2, column).FieldLeft = Cube(2, 1, column).FieldLeft
+            Cube(2, 1, column).FieldLeft = Cube(1, 0, column).FieldLeft
+            Cube(1, 0, column).FieldLeft = col
 
-            col = Cube(0, 0, colomn).FieldRight
-            Cube(0, 0, colomn).FieldRight = Cube(0, 2, colomn).FieldRight
-            Cube(0, 2, colomn).FieldRight = Cube(2, 2, colomn).FieldRight
-            Cube(2, 2, colomn).FieldRight = Cube(2, 0, colomn).FieldRight
-            Cube(2, 0, colomn).FieldRight = col
+            col = Cube(0, 0, column).FieldRight
+            Cube(0, 0, column).FieldRight = Cube(0, 2, column).FieldRight
+            Cube(0, 2, column).FieldRight = Cube(2, 2, column).FieldRight
+            Cube(2, 2, column).FieldRight = Cube(2, 0, column).FieldRight
+            Cube(2, 0, column).FieldRight = col
 
-            col = Cube(0, 1, colomn).FieldRight
-            Cube(0, 1, colomn).FieldRight = Cube(1, 2, colomn).FieldRight
-            Cube(1, 2, colomn).FieldRight = Cube(2, 1, colomn).FieldRight
-            Cube(2, 1, colomn).FieldRight = Cube(1, 0, colomn).FieldRight
-            Cube(1, 0, colomn).FieldRight = col
+            col = Cube(0, 1, column).FieldRight
+            Cube(0, 1, column).FieldRight = Cube(1, 2, column).FieldRight
+            Cube(1, 2, column).FieldRight = Cube(2, 1, column).FieldRight
+            Cube(2, 1, column).FieldRight = Cube(1, 0, column).FieldRight
+            Cube(1, 0, column).FieldRight = col
         End Sub
 
         ''' <summary>
-        ''' Turns one row right: left to front, front to right, right to back, back to left. colomn
-        ''' selects the row (second index), 0 to 2.
+        ''' Turns one row right: left to front, front to right, right to back, back to left. row is
+        ''' the second index, 0 to 2.
         ''' </summary>
-        Public Sub SpinHorizonRight(ByVal colomn As Integer)
+        Public Sub SpinHorizonRight(ByVal row As Integer)
             Dim col As System.Drawing.Color
-            col = Cube(0, colomn, 0).FieldFront
-            Cube(0, colomn, 0).FieldFront = Cube(2, colomn, 0).FieldLeft
-            Cube(2, colomn, 0).FieldLeft = Cube(2, colomn, 2).FieldBack
-            Cube(2, colomn, 2).FieldBack = Cube(0, colomn, 2).FieldRight
-            Cube(0, colomn, 2).FieldRight = col
+            col = Cube(0, row, 0).FieldFront
+            Cube(0, row, 0).FieldFront = Cube(2, row, 0).FieldLeft
+            Cube(2, row, 0).FieldLeft = Cube(2, row, 2).FieldBack
+            Cube(2, row, 2).FieldBack = Cube(0, row, 2).FieldRight
+            Cube(0, row, 2).FieldRight = col
 
-            col = Cube(0, colomn, 1).FieldFront
-            Cube(0, colomn, 1).FieldFront = Cube(1, colomn, 0).FieldLeft
-            Cube(1, colomn, 0).FieldLeft = Cube(2, colomn, 1).FieldBack
-            Cube(2, colomn, 1).FieldBack = Cube(1, colomn, 2).FieldRight
-            Cube(1, colomn, 2).FieldRight = col
+            col = Cube(0, row, 1).FieldFront
+            Cube(0, row, 1).FieldFront = Cube(1, row, 0).FieldLeft
+            Cube(1, row, 0).FieldLeft = Cube(2, row, 1).FieldBack
+            Cube(2, row, 1).FieldBack = Cube(1, row, 2).FieldRight
+            Cube(1, row, 2).FieldRight = col
 
-            col = Cube(0, colomn, 2).FieldFront
-            Cube(0, colomn, 2).FieldFront = Cube(0, colomn, 0).FieldLeft
-            Cube(0, colomn, 0).FieldLeft = Cube(2, colomn, 0).FieldBack
-            Cube(2, colomn, 0).FieldBack = Cube(2, colomn, 2).FieldRight
-            Cube(2, colomn, 2).FieldRight = col
+            col = Cube(0, row, 2).FieldFront
+            Cube(0, row, 2).FieldFront = Cube(0, row, 0).FieldLeft
+            Cube(0, row, 0).FieldLeft = Cube(2, row, 0).FieldBack
+            Cube(2, row, 0).FieldBack = Cube(2, row, 2).FieldRight
+            Cube(2, row, 2).FieldRight = col
 
             ' Top and under turn within their plane; only row 0's top and row 2's under are on the
             ' surface, but every row cycles both.
-            col = Cube(0, colomn, 0).FieldTop
-            Cube(0, colomn, 0).FieldTop = Cube(2, colomn, 0).FieldTop
-            Cube(2, colomn, 0).FieldTop = Cube(2, colomn, 2).FieldTop
-            Cube(2, colomn, 2).FieldTop = Cube(0, colomn, 2).FieldTop
-            Cube(0, colomn, 2).FieldTop = col
+            col = Cube(0, row, 0).FieldTop
+            Cube(0, row, 0).FieldTop = Cube(2, row, 0).FieldTop
+            Cube(2, row, 0).FieldTop = Cube(2, row, 2).FieldTop
+            Cube(2, row, 2).FieldTop = Cube(0, row, 2).FieldTop
+            Cube(0, row, 2).FieldTop = col
 
-            col = Cube(0, colomn, 1).FieldTop
-            Cube(0, colomn, 1).FieldTop = Cube(1, colomn, 0).FieldTop
-            Cube(1, colomn, 0).FieldTop = Cube(2, colomn, 1).FieldTop
-            Cube(2, colomn, 1).FieldTop = Cube(1, colomn, 2).FieldTop
-            Cube(1, colomn, 2).FieldTop = col
+            col = Cube(0, row, 1).FieldTop
+            Cube(0, row, 1).FieldTop = Cube(1, row, 0).FieldTop
+            Cube(1, row, 0).FieldTop = Cube(2, row, 1).FieldTop
+            Cube(2, row, 1).FieldTop = Cube(1, row, 2).FieldTop
+            Cube(1, row, 2).FieldTop = col
 
-            col = Cube(0, colomn, 0).FieldUnder
-            Cube(0, colomn, 0).FieldUnder = Cube(2, colomn, 0).FieldUnder
-            Cube(2, colomn, 0).FieldUnder = Cube(2, colomn, 2).FieldUnder
-            Cube(2, colomn, 2).FieldUnder = Cube(0, colomn, 2).FieldUnder
-            Cube(0, colomn, 2).FieldUnder = col
+            col = Cube(0, row, 0).FieldUnder
+            Cube(0, row, 0).FieldUnder = Cube(2, row, 0).FieldUnder
+            Cube(2, row, 0).FieldUnder = Cube(2, row, 2).FieldUnder
+            Cube(2, row, 2).FieldUnder = Cube(0, row, 2).FieldUnder
+            Cube(0, row, 2).FieldUnder = col
 
 
-            col = Cube(0, colomn, 1).FieldUnder
-            Cube(0, colomn, 1).FieldUnder = Cube(1, colomn, 0).FieldUnder
-            Cube(1, colomn, 0).FieldUnder = Cube(2, colomn, 1).FieldUnder
-            Cube(2, colomn, 1).FieldUnder = Cube(1, colomn, 2).FieldUnder
-            Cube(1, colomn, 2).FieldUnder = col
+            col = Cube(0, row, 1).FieldUnder
+            Cube(0, row, 1).FieldUnder = Cube(1, row, 0).FieldUnder
+            Cube(1, row, 0).FieldUnder = Cube(2, row, 1).FieldUnder
+            Cube(2, row, 1).FieldUnder = Cube(1, row, 2).FieldUnder
+            Cube(1, row, 2).FieldUnder = col
 
         End Sub
 
@@ -230,58 +230,58 @@ Module RubiksCube
             Call FormatCube()
         End Sub
 
-        Public Sub SpinVerticalUp(ByVal colomn As Integer)
+        Public Sub SpinVerticalUp(ByVal column As Integer)
             Dim col As System.Drawing.Color
-            col = Cube(0, 0, colomn).FieldTop
-            Cube(0, 0, colomn).FieldTop = Cube(0, 1, colomn).FieldFront
-            Cube(0, 1, colomn).FieldFront = Cube(1, 1, colomn).FieldUnder
-            Cube(1, 1, colomn).FieldUnder = Cube(1, 0, colomn).FieldBack
-            Cube(1, 0, colomn).FieldBack = col
+            col = Cube(0, 0, column).FieldTop
+            Cube(0, 0, column).FieldTop = Cube(0, 1, column).FieldFront
+            Cube(0, 1, column).FieldFront = Cube(1, 1, column).FieldUnder
+            Cube(1, 1, column).FieldUnder = Cube(1, 0, column).FieldBack
+            Cube(1, 0, column).FieldBack = col
 
-            col = Cube(1, 0, colomn).FieldTop
-            Cube(1, 0, colomn).FieldTop = Cube(0, 0, colomn).FieldFront
-            Cube(0, 0, colomn).FieldFront = Cube(0, 1, colomn).FieldUnder
-            Cube(0, 1, colomn).FieldUnder = Cube(1, 1, colomn).FieldBack
-            Cube(1, 1, colomn).FieldBack = col
+            col = Cube(1, 0, column).FieldTop
+            Cube(1, 0, column).FieldTop = Cube(0, 0, column).FieldFront
+            Cube(0, 0, column).FieldFront = Cube(0, 1, column).FieldUnder
+            Cube(0, 1, column).FieldUnder = Cube(1, 1, column).FieldBack
+            Cube(1, 1, column).FieldBack = col
 
-            col = Cube(0, 0, colomn).FieldLeft
-            Cube(0, 0, colomn).FieldLeft = Cube(0, 1, colomn).FieldLeft
-            Cube(0, 1, colomn).FieldLeft = Cube(1, 1, colomn).FieldLeft
-            Cube(1, 1, colomn).FieldLeft = Cube(1, 0, colomn).FieldLeft
-            Cube(1, 0, colomn).FieldLeft = col
+            col = Cube(0, 0, column).FieldLeft
+            Cube(0, 0, column).FieldLeft = Cube(0, 1, column).FieldLeft
+            Cube(0, 1, column).FieldLeft = Cube(1, 1, column).FieldLeft
+            Cube(1, 1, column).FieldLeft = Cube(1, 0, column).FieldLeft
+            Cube(1, 0, column).FieldLeft = col
 
-            col = Cube(0, 0, colomn).FieldRight
-            Cube(0, 0, colomn).FieldRight = Cube(0, 1, colomn).FieldRight
-            Cube(0, 1, colomn).FieldRight = Cube(1, 1, colomn).FieldRight
-            Cube(1, 1, colomn).FieldRight = Cube(1, 0, colomn).FieldRight
-            Cube(1, 0, colomn).FieldRight = col
+            col = Cube(0, 0, column).FieldRight
+            Cube(0, 0, column).FieldRight = Cube(0, 1, column).FieldRight
+            Cube(0, 1, column).FieldRight = Cube(1, 1, column).FieldRight
+            Cube(1, 1, column).FieldRight = Cube(1, 0, column).FieldRight
+            Cube(1, 0, column).FieldRight = col
         End Sub
 
-        Public Sub SpinHorizonRight(ByVal colomn As Integer)
+        Public Sub SpinHorizonRight(ByVal row As Integer)
             Dim col As System.Drawing.Color
-            col = Cube(0, colomn, 0).FieldFront
-            Cube(0, colomn, 0).FieldFront = Cube(1, colomn, 0).FieldLeft
-            Cube(1, colomn, 0).FieldLeft = Cube(1, colomn, 1).FieldBack
-            Cube(1, colomn, 1).FieldBack = Cube(0, colomn, 1).FieldRight
-            Cube(0, colomn, 1).FieldRight = col
+            col = Cube(0, row, 0).FieldFront
+            Cube(0, row, 0).FieldFront = Cube(1, row, 0).FieldLeft
+            Cube(1, row, 0).FieldLeft = Cube(1, row, 1).FieldBack
+            Cube(1, row, 1).FieldBack = Cube(0, row, 1).FieldRight
+            Cube(0, row, 1).FieldRight = col
 
-            col = Cube(0, colomn, 1).FieldFront
-            Cube(0, colomn, 1).FieldFront = Cube(0, colomn, 0).FieldLeft
-            Cube(0, colomn, 0).FieldLeft = Cube(1, colomn, 0).FieldBack
-            Cube(1, colomn, 0).FieldBack = Cube(1, colomn, 1).FieldRight
-            Cube(1, colomn, 1).FieldRight = col
+            col = Cube(0, row, 1).FieldFront
+            Cube(0, row, 1).FieldFront = Cube(0, row, 0).FieldLeft
+            Cube(0, row, 0).FieldLeft = Cube(1, row, 0).FieldBack
+            Cube(1, row, 0).FieldBack = Cube(1, row, 1).FieldRight
+            Cube(1, row, 1).FieldRight = col
 
-            col = Cube(0, colomn, 0).FieldTop
-            Cube(0, colomn, 0).FieldTop = Cube(1, colomn, 0).FieldTop
-            Cube(1, colomn, 0).FieldTop = Cube(1, colomn, 1).FieldTop
-            Cube(1, colomn, 1).FieldTop = Cube(0, colomn, 1).FieldTop
-            Cube(0, colomn, 1).FieldTop = col
+            col = Cube(0, row, 0).FieldTop
+            Cube(0, row, 0).FieldTop = Cube(1, row, 0).FieldTop
+            Cube(1, row, 0).FieldTop = Cube(1, row, 1).FieldTop
+            Cube(1, row, 1).FieldTop = Cube(0, row, 1).FieldTop
+            Cube(0, row, 1).FieldTop = col
 
-            col = Cube(0, colomn, 0).FieldUnder
-            Cube(0, colomn, 0).FieldUnder = Cube(1, colomn, 0).FieldUnder
-            Cube(1, colomn, 0).FieldUnder = Cube(1, colomn, 1).FieldUnder
-            Cube(1, colomn, 1).FieldUnder = Cube(0, colomn, 1).FieldUnder
-            Cube(0, colomn, 1).FieldUnder = col
+            col = Cube(0, row, 0).FieldUnder
+            Cube(0, row, 0).FieldUnder = Cube(1, row, 0).FieldUnder
+            Cube(1, row, 0).FieldUnder = Cube(1, row, 1).FieldUnder
+            Cube(1, row, 1).FieldUnder = Cube(0, row, 1).FieldUnder
+            Cube(0, row, 1).FieldUnder = col
         End Sub
 
         Public Sub FormatCube()

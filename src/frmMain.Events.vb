@@ -242,7 +242,7 @@ Partial Public Class frmMain
     ''' Shared by the three upward column buttons. Each button's Tag holds the column index passed
     ''' to the spin, so it must be 0, 1 or 2. Tag is an Object and is passed late-bound.
     ''' </summary>
-    Private Sub btnUpColomn3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpRight3.Click, btnUpCenter3.Click, btnUpLeft3.Click
+    Private Sub btnUpColumn3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpRight3.Click, btnUpCenter3.Click, btnUpLeft3.Click
         '列のスピンメソッドを実行
         Cube3.SpinVerticalUp(sender.Tag)
         ' The faces are redrawn before the solved check so the winning move is visible behind the
@@ -270,7 +270,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub btnRightColomn3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRightUnder3.Click, btnRightCenter3.Click, btnRightTop3.Click
+    Private Sub btnRightRow3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRightUnder3.Click, btnRightCenter3.Click, btnRightTop3.Click
         '行のスピンメソッドを実行
         Cube3.SpinHorizonRight(sender.Tag)
         DspCubeAll3()
@@ -292,7 +292,7 @@ Partial Public Class frmMain
     ''' <summary>
     ''' Same as the upward column handler, but the column is spun up three times to move it down.
     ''' </summary>
-    Private Sub btnDownColomn3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDownRight3.Click, btnDownCenter3.Click, btnDownLeft3.Click
+    Private Sub btnDownColumn3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDownRight3.Click, btnDownCenter3.Click, btnDownLeft3.Click
         Dim intCnt As Integer
         For intCnt = 0 To 2
             '列のスピンメソッドを実行
@@ -314,7 +314,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub btnLeftColomn3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLeftUnder3.Click, btnLeftCenter3.Click, btnLeftTop3.Click
+    Private Sub btnLeftRow3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLeftUnder3.Click, btnLeftCenter3.Click, btnLeftTop3.Click
         Dim intCnt As Integer
         For intCnt = 0 To 2
             '行のスピンメソッドを実行
@@ -373,7 +373,7 @@ Partial Public Class frmMain
     ''' <summary>
     ''' On the 2x2 cube the Tag values must be 0 or 1.
     ''' </summary>
-    Private Sub btnUpColomn2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpRight2.Click, btnUpLeft2.Click
+    Private Sub btnUpColumn2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpRight2.Click, btnUpLeft2.Click
         '列のスピンメソッドを実行
         Cube2.SpinVerticalUp(sender.Tag)
         DspCubeAll2()
@@ -392,7 +392,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub btnRightColomn2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRightUnder2.Click, btnRightTop2.Click
+    Private Sub btnRightRow2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRightUnder2.Click, btnRightTop2.Click
         '行のスピンメソッドを実行
         Cube2.SpinHorizonRight(sender.Tag)
         DspCubeAll2()
@@ -411,7 +411,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub btnDownColomn2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDownRight2.Click, btnDownLeft2.Click
+    Private Sub btnDownColumn2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDownRight2.Click, btnDownLeft2.Click
         Dim intCnt As Integer
         For intCnt = 0 To 2
             '列のスピンメソッドを実行
@@ -433,7 +433,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub btnLeftColomn2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLeftUnder2.Click, btnLeftTop2.Click
+    Private Sub btnLeftRow2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLeftUnder2.Click, btnLeftTop2.Click
         Dim intCnt As Integer
         For intCnt = 0 To 2
             '行のスピンメソッドを実行
