@@ -1,5 +1,3 @@
-Imports System.Drawing.Color
-Imports System.Drawing.Brushes
 Module RubiksCube
 
     ''' <summary>
@@ -161,13 +159,13 @@ Module RubiksCube
         End Sub
 
         Public Sub SelectCube()
-            Dim llngCount As Integer
+            Dim lintCount As Integer
 
             ' Randomize seeds from the system timer, so each scramble differs.
             Randomize()
             ' 1000 rounds of one column-up and one row-right turn, applied on top of the current
             ' state; nothing resets the cube here.
-            For llngCount = 0 To 999
+            For lintCount = 0 To 999
                 ' Rnd is in [0, 1), so Int(3 * Rnd()) is 0, 1 or 2; Rnd 0.999 gives Int(2.997) =
                 ' 2.
                 SpinVerticalUp(Int(3 * Rnd()))
@@ -303,10 +301,10 @@ Module RubiksCube
         End Sub
 
         Public Sub SelectCube()
-            Dim llngCount As Integer
+            Dim lintCount As Integer
 
             Randomize()
-            For llngCount = 0 To 999
+            For lintCount = 0 To 999
                 ' Int(2 * Rnd()) is 0 or 1, matching the two columns and rows.
                 SpinVerticalUp(Int(2 * Rnd()))
                 SpinHorizonRight(Int(2 * Rnd()))
