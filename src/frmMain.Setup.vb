@@ -6,92 +6,92 @@ Partial Public Class frmMain
 
     ''' ----------------------------------------------------------------
     ''' <summary>３段目用コントロールの表示を設定</summary>
-    ''' <param name="b">表示の設定</param>
+    ''' <param name="blnVisible">表示の設定</param>
     ''' <remarks></remarks>
     ''' ----------------------------------------------------------------
-    Private Sub SetSize3ControlsVisible(ByVal b As Boolean)
+    Private Sub SetSize3ControlsVisible(ByVal blnVisible As Boolean)
         ' Every 3×3 control is listed here: 16 turn buttons and 63 face labels, nine for the main
         ' board and nine for each of six faces. A control added to the 3×3 layout must also be
         ' added here, or it stays on screen while the 2×2 board is shown.
-        btnUpCube3.Visible = b                          ' ボタン表示設定
-        btnRightCube3.Visible = b                       ' ボタン表示設定
-        btnDownCube3.Visible = b                        ' ボタン表示設定
-        btnLeftCube3.Visible = b                        ' ボタン表示設定
-        btnUpLeft3.Visible = b                          ' ボタン表示設定
-        btnUpCenter3.Visible = b                        ' ボタン表示設定
-        btnUpRight3.Visible = b                         ' ボタン表示設定
-        btnRightTop3.Visible = b                        ' ボタン表示設定
-        btnRightCenter3.Visible = b                     ' ボタン表示設定
-        btnRightUnder3.Visible = b                      ' ボタン表示設定
-        btnDownRight3.Visible = b                       ' ボタン表示設定
-        btnDownCenter3.Visible = b                      ' ボタン表示設定
-        btnDownLeft3.Visible = b                        ' ボタン表示設定
-        btnLeftUnder3.Visible = b                       ' ボタン表示設定
-        btnLeftCenter3.Visible = b                      ' ボタン表示設定
-        btnLeftTop3.Visible = b                         ' ボタン表示設定
-        lblTopLeftMain3.Visible = b                     ' ラベル表示設定
-        lblTopCenterMain3.Visible = b                   ' ラベル表示設定
-        lblTopRightMain3.Visible = b                    ' ラベル表示設定
-        lblCenterLeftMain3.Visible = b                  ' ラベル表示設定
-        lblCenterCenterMain3.Visible = b                ' ラベル表示設定
-        lblCenterRightMain3.Visible = b                 ' ラベル表示設定
-        lblUnderLeftMain3.Visible = b                   ' ラベル表示設定
-        lblUnderCenterMain3.Visible = b                 ' ラベル表示設定
-        lblUnderRightMain3.Visible = b                  ' ラベル表示設定
-        lblTopLeftFront3.Visible = b                    ' ラベル表示設定
-        lblTopCenterFront3.Visible = b                  ' ラベル表示設定
-        lblTopRightFront3.Visible = b                   ' ラベル表示設定
-        lblCenterLeftFront3.Visible = b                 ' ラベル表示設定
-        lblCenterCenterFront3.Visible = b               ' ラベル表示設定
-        lblCenterRightFront3.Visible = b                ' ラベル表示設定
-        lblUnderLeftFront3.Visible = b                  ' ラベル表示設定
-        lblUnderCenterFront3.Visible = b                ' ラベル表示設定
-        lblUnderRightFront3.Visible = b                 ' ラベル表示設定
-        lblTopLeftLeft3.Visible = b                     ' ラベル表示設定
-        lblTopCenterLeft3.Visible = b                   ' ラベル表示設定
-        lblTopRightLeft3.Visible = b                    ' ラベル表示設定
-        lblCenterLeftLeft3.Visible = b                  ' ラベル表示設定
-        lblCenterCenterLeft3.Visible = b                ' ラベル表示設定
-        lblCenterRightLeft3.Visible = b                 ' ラベル表示設定
-        lblUnderLeftLeft3.Visible = b                   ' ラベル表示設定
-        lblUnderCenterLeft3.Visible = b                 ' ラベル表示設定
-        lblUnderRightLeft3.Visible = b                  ' ラベル表示設定
-        lblTopLeftRight3.Visible = b                    ' ラベル表示設定
-        lblTopCenterRight3.Visible = b                  ' ラベル表示設定
-        lblTopRightRight3.Visible = b                   ' ラベル表示設定
-        lblCenterLeftRight3.Visible = b                 ' ラベル表示設定
-        lblCenterCenterRight3.Visible = b               ' ラベル表示設定
-        lblCenterRightRight3.Visible = b                ' ラベル表示設定
-        lblUnderLeftRight3.Visible = b                  ' ラベル表示設定
-        lblUnderCenterRight3.Visible = b                ' ラベル表示設定
-        lblUnderRightRight3.Visible = b                 ' ラベル表示設定
-        lblTopLeftTop3.Visible = b                      ' ラベル表示設定
-        lblTopCenterTop3.Visible = b                    ' ラベル表示設定
-        lblTopRightTop3.Visible = b                     ' ラベル表示設定
-        lblCenterLeftTop3.Visible = b                   ' ラベル表示設定
-        lblCenterCenterTop3.Visible = b                 ' ラベル表示設定
-        lblCenterRightTop3.Visible = b                  ' ラベル表示設定
-        lblUnderLeftTop3.Visible = b                    ' ラベル表示設定
-        lblUnderCenterTop3.Visible = b                  ' ラベル表示設定
-        lblUnderRightTop3.Visible = b                   ' ラベル表示設定
-        lblTopLeftUnder3.Visible = b                    ' ラベル表示設定
-        lblTopCenterUnder3.Visible = b                  ' ラベル表示設定
-        lblTopRightUnder3.Visible = b                   ' ラベル表示設定
-        lblCenterLeftUnder3.Visible = b                 ' ラベル表示設定
-        lblCenterCenterUnder3.Visible = b               ' ラベル表示設定
-        lblCenterRightUnder3.Visible = b                ' ラベル表示設定
-        lblUnderLeftUnder3.Visible = b                  ' ラベル表示設定
-        lblUnderCenterUnder3.Visible = b                ' ラベル表示設定
-        lblUnderRightUnder3.Visible = b                 ' ラベル表示設定
-        lblTopLeftBack3.Visible = b                     ' ラベル表示設定
-        lblTopCenterBack3.Visible = b                   ' ラベル表示設定
-        lblTopRightBack3.Visible = b                    ' ラベル表示設定
-        lblCenterLeftBack3.Visible = b                  ' ラベル表示設定
-        lblCenterCenterBack3.Visible = b                ' ラベル表示設定
-        lblCenterRightBack3.Visible = b                 ' ラベル表示設定
-        lblUnderLeftBack3.Visible = b                   ' ラベル表示設定
-        lblUnderCenterBack3.Visible = b                 ' ラベル表示設定
-        lblUnderRightBack3.Visible = b                  ' ラベル表示設定
+        btnUpCube3.Visible = blnVisible                 ' ボタン表示設定
+        btnRightCube3.Visible = blnVisible              ' ボタン表示設定
+        btnDownCube3.Visible = blnVisible               ' ボタン表示設定
+        btnLeftCube3.Visible = blnVisible               ' ボタン表示設定
+        btnUpLeft3.Visible = blnVisible                 ' ボタン表示設定
+        btnUpCenter3.Visible = blnVisible               ' ボタン表示設定
+        btnUpRight3.Visible = blnVisible                ' ボタン表示設定
+        btnRightTop3.Visible = blnVisible               ' ボタン表示設定
+        btnRightCenter3.Visible = blnVisible            ' ボタン表示設定
+        btnRightUnder3.Visible = blnVisible             ' ボタン表示設定
+        btnDownRight3.Visible = blnVisible              ' ボタン表示設定
+        btnDownCenter3.Visible = blnVisible             ' ボタン表示設定
+        btnDownLeft3.Visible = blnVisible               ' ボタン表示設定
+        btnLeftUnder3.Visible = blnVisible              ' ボタン表示設定
+        btnLeftCenter3.Visible = blnVisible             ' ボタン表示設定
+        btnLeftTop3.Visible = blnVisible                ' ボタン表示設定
+        lblTopLeftMain3.Visible = blnVisible            ' ラベル表示設定
+        lblTopCenterMain3.Visible = blnVisible          ' ラベル表示設定
+        lblTopRightMain3.Visible = blnVisible           ' ラベル表示設定
+        lblCenterLeftMain3.Visible = blnVisible         ' ラベル表示設定
+        lblCenterCenterMain3.Visible = blnVisible       ' ラベル表示設定
+        lblCenterRightMain3.Visible = blnVisible        ' ラベル表示設定
+        lblUnderLeftMain3.Visible = blnVisible          ' ラベル表示設定
+        lblUnderCenterMain3.Visible = blnVisible        ' ラベル表示設定
+        lblUnderRightMain3.Visible = blnVisible         ' ラベル表示設定
+        lblTopLeftFront3.Visible = blnVisible           ' ラベル表示設定
+        lblTopCenterFront3.Visible = blnVisible         ' ラベル表示設定
+        lblTopRightFront3.Visible = blnVisible          ' ラベル表示設定
+        lblCenterLeftFront3.Visible = blnVisible        ' ラベル表示設定
+        lblCenterCenterFront3.Visible = blnVisible      ' ラベル表示設定
+        lblCenterRightFront3.Visible = blnVisible       ' ラベル表示設定
+        lblUnderLeftFront3.Visible = blnVisible         ' ラベル表示設定
+        lblUnderCenterFront3.Visible = blnVisible       ' ラベル表示設定
+        lblUnderRightFront3.Visible = blnVisible        ' ラベル表示設定
+        lblTopLeftLeft3.Visible = blnVisible            ' ラベル表示設定
+        lblTopCenterLeft3.Visible = blnVisible          ' ラベル表示設定
+        lblTopRightLeft3.Visible = blnVisible           ' ラベル表示設定
+        lblCenterLeftLeft3.Visible = blnVisible         ' ラベル表示設定
+        lblCenterCenterLeft3.Visible = blnVisible       ' ラベル表示設定
+        lblCenterRightLeft3.Visible = blnVisible        ' ラベル表示設定
+        lblUnderLeftLeft3.Visible = blnVisible          ' ラベル表示設定
+        lblUnderCenterLeft3.Visible = blnVisible        ' ラベル表示設定
+        lblUnderRightLeft3.Visible = blnVisible         ' ラベル表示設定
+        lblTopLeftRight3.Visible = blnVisible           ' ラベル表示設定
+        lblTopCenterRight3.Visible = blnVisible         ' ラベル表示設定
+        lblTopRightRight3.Visible = blnVisible          ' ラベル表示設定
+        lblCenterLeftRight3.Visible = blnVisible        ' ラベル表示設定
+        lblCenterCenterRight3.Visible = blnVisible      ' ラベル表示設定
+        lblCenterRightRight3.Visible = blnVisible       ' ラベル表示設定
+        lblUnderLeftRight3.Visible = blnVisible         ' ラベル表示設定
+        lblUnderCenterRight3.Visible = blnVisible       ' ラベル表示設定
+        lblUnderRightRight3.Visible = blnVisible        ' ラベル表示設定
+        lblTopLeftTop3.Visible = blnVisible             ' ラベル表示設定
+        lblTopCenterTop3.Visible = blnVisible           ' ラベル表示設定
+        lblTopRightTop3.Visible = blnVisible            ' ラベル表示設定
+        lblCenterLeftTop3.Visible = blnVisible          ' ラベル表示設定
+        lblCenterCenterTop3.Visible = blnVisible        ' ラベル表示設定
+        lblCenterRightTop3.Visible = blnVisible         ' ラベル表示設定
+        lblUnderLeftTop3.Visible = blnVisible           ' ラベル表示設定
+        lblUnderCenterTop3.Visible = blnVisible         ' ラベル表示設定
+        lblUnderRightTop3.Visible = blnVisible          ' ラベル表示設定
+        lblTopLeftUnder3.Visible = blnVisible           ' ラベル表示設定
+        lblTopCenterUnder3.Visible = blnVisible         ' ラベル表示設定
+        lblTopRightUnder3.Visible = blnVisible          ' ラベル表示設定
+        lblCenterLeftUnder3.Visible = blnVisible        ' ラベル表示設定
+        lblCenterCenterUnder3.Visible = blnVisible      ' ラベル表示設定
+        lblCenterRightUnder3.Visible = blnVisible       ' ラベル表示設定
+        lblUnderLeftUnder3.Visible = blnVisible         ' ラベル表示設定
+        lblUnderCenterUnder3.Visible = blnVisible       ' ラベル表示設定
+        lblUnderRightUnder3.Visible = blnVisible        ' ラベル表示設定
+        lblTopLeftBack3.Visible = blnVisible            ' ラベル表示設定
+        lblTopCenterBack3.Visible = blnVisible          ' ラベル表示設定
+        lblTopRightBack3.Visible = blnVisible           ' ラベル表示設定
+        lblCenterLeftBack3.Visible = blnVisible         ' ラベル表示設定
+        lblCenterCenterBack3.Visible = blnVisible       ' ラベル表示設定
+        lblCenterRightBack3.Visible = blnVisible        ' ラベル表示設定
+        lblUnderLeftBack3.Visible = blnVisible          ' ラベル表示設定
+        lblUnderCenterBack3.Visible = blnVisible        ' ラベル表示設定
+        lblUnderRightBack3.Visible = blnVisible         ' ラベル表示設定
     End Sub
 
 #End Region
@@ -100,24 +100,24 @@ Partial Public Class frmMain
 
     ''' ----------------------------------------------------------------
     ''' <summary>２段目用ボタンの有効・無効を設定</summary>
-    ''' <param name="b">有効・無効</param>
+    ''' <param name="blnEnabled">有効・無効</param>
     ''' <remarks></remarks>
     ''' ----------------------------------------------------------------
-    Private Sub SetSize2ButtonsEnabled(ByVal b As Boolean)
+    Private Sub SetSize2ButtonsEnabled(ByVal blnEnabled As Boolean)
         ' The 2×2 board has no centre row or column, so there are only the four cube buttons and
         ' eight edge buttons to toggle.
-        btnUpCube2.Enabled = b              ' ボタン有効・無効設定
-        btnRightCube2.Enabled = b           ' ボタン有効・無効設定
-        btnDownCube2.Enabled = b            ' ボタン有効・無効設定
-        btnLeftCube2.Enabled = b            ' ボタン有効・無効設定
-        btnUpLeft2.Enabled = b              ' ボタン有効・無効設定
-        btnUpRight2.Enabled = b             ' ボタン有効・無効設定
-        btnRightTop2.Enabled = b            ' ボタン有効・無効設定
-        btnRightUnder2.Enabled = b          ' ボタン有効・無効設定
-        btnDownRight2.Enabled = b           ' ボタン有効・無効設定
-        btnDownLeft2.Enabled = b            ' ボタン有効・無効設定
-        btnLeftUnder2.Enabled = b           ' ボタン有効・無効設定
-        btnLeftTop2.Enabled = b             ' ボタン有効・無効設定
+        btnUpCube2.Enabled = blnEnabled     ' ボタン有効・無効設定
+        btnRightCube2.Enabled = blnEnabled  ' ボタン有効・無効設定
+        btnDownCube2.Enabled = blnEnabled   ' ボタン有効・無効設定
+        btnLeftCube2.Enabled = blnEnabled   ' ボタン有効・無効設定
+        btnUpLeft2.Enabled = blnEnabled     ' ボタン有効・無効設定
+        btnUpRight2.Enabled = blnEnabled    ' ボタン有効・無効設定
+        btnRightTop2.Enabled = blnEnabled   ' ボタン有効・無効設定
+        btnRightUnder2.Enabled = blnEnabled ' ボタン有効・無効設定
+        btnDownRight2.Enabled = blnEnabled  ' ボタン有効・無効設定
+        btnDownLeft2.Enabled = blnEnabled   ' ボタン有効・無効設定
+        btnLeftUnder2.Enabled = blnEnabled  ' ボタン有効・無効設定
+        btnLeftTop2.Enabled = blnEnabled    ' ボタン有効・無効設定
     End Sub
 
 #End Region
@@ -126,52 +126,52 @@ Partial Public Class frmMain
 
     ''' ----------------------------------------------------------------
     ''' <summary>２段目用ボタンの表示を設定</summary>
-    ''' <param name="b">表示・非表示</param>
+    ''' <param name="blnVisible">表示・非表示</param>
     ''' <remarks></remarks>
     ''' ----------------------------------------------------------------
-    Private Sub SetSize2ControlsVisible(ByVal b As Boolean)
+    Private Sub SetSize2ControlsVisible(ByVal blnVisible As Boolean)
         ' This covers 12 buttons plus four labels for the main board and for each of six faces, 40
         ' controls in all. Keep the button list in step with SetSize2ButtonsEnabled.
-        btnUpCube2.Visible = b          ' ボタン表示設定
-        btnRightCube2.Visible = b       ' ボタン表示設定
-        btnDownCube2.Visible = b        ' ボタン表示設定
-        btnLeftCube2.Visible = b        ' ボタン表示設定
-        btnUpLeft2.Visible = b          ' ボタン表示設定
-        btnUpRight2.Visible = b         ' ボタン表示設定
-        btnRightTop2.Visible = b        ' ボタン表示設定
-        btnRightUnder2.Visible = b      ' ボタン表示設定
-        btnDownRight2.Visible = b       ' ボタン表示設定
-        btnDownLeft2.Visible = b        ' ボタン表示設定
-        btnLeftUnder2.Visible = b       ' ボタン表示設定
-        btnLeftTop2.Visible = b         ' ボタン表示設定
-        lblTopLeftMain2.Visible = b     ' ラベル表示設定
-        lblTopRightMain2.Visible = b    ' ラベル表示設定
-        lblUnderLeftMain2.Visible = b   ' ラベル表示設定
-        lblUnderRightMain2.Visible = b  ' ラベル表示設定
-        lblTopLeftFront2.Visible = b    ' ラベル表示設定
-        lblTopRightFront2.Visible = b   ' ラベル表示設定
-        lblUnderLeftFront2.Visible = b  ' ラベル表示設定
-        lblUnderRightFront2.Visible = b ' ラベル表示設定
-        lblTopLeftLeft2.Visible = b     ' ラベル表示設定
-        lblTopRightLeft2.Visible = b    ' ラベル表示設定
-        lblUnderLeftLeft2.Visible = b   ' ラベル表示設定
-        lblUnderRightLeft2.Visible = b  ' ラベル表示設定
-        lblTopLeftRight2.Visible = b    ' ラベル表示設定
-        lblTopRightRight2.Visible = b   ' ラベル表示設定
-        lblUnderLeftRight2.Visible = b  ' ラベル表示設定
-        lblUnderRightRight2.Visible = b ' ラベル表示設定
-        lblTopLeftTop2.Visible = b      ' ラベル表示設定
-        lblTopRightTop2.Visible = b     ' ラベル表示設定
-        lblUnderLeftTop2.Visible = b    ' ラベル表示設定
-        lblUnderRightTop2.Visible = b   ' ラベル表示設定
-        lblTopLeftUnder2.Visible = b    ' ラベル表示設定
-        lblTopRightUnder2.Visible = b   ' ラベル表示設定
-        lblUnderLeftUnder2.Visible = b  ' ラベル表示設定
-        lblUnderRightUnder2.Visible = b ' ラベル表示設定
-        lblTopLeftBack2.Visible = b     ' ラベル表示設定
-        lblTopRightBack2.Visible = b    ' ラベル表示設定
-        lblUnderLeftBack2.Visible = b   ' ラベル表示設定
-        lblUnderRightBack2.Visible = b  ' ラベル表示設定
+        btnUpCube2.Visible = blnVisible          ' ボタン表示設定
+        btnRightCube2.Visible = blnVisible       ' ボタン表示設定
+        btnDownCube2.Visible = blnVisible        ' ボタン表示設定
+        btnLeftCube2.Visible = blnVisible        ' ボタン表示設定
+        btnUpLeft2.Visible = blnVisible          ' ボタン表示設定
+        btnUpRight2.Visible = blnVisible         ' ボタン表示設定
+        btnRightTop2.Visible = blnVisible        ' ボタン表示設定
+        btnRightUnder2.Visible = blnVisible      ' ボタン表示設定
+        btnDownRight2.Visible = blnVisible       ' ボタン表示設定
+        btnDownLeft2.Visible = blnVisible        ' ボタン表示設定
+        btnLeftUnder2.Visible = blnVisible       ' ボタン表示設定
+        btnLeftTop2.Visible = blnVisible         ' ボタン表示設定
+        lblTopLeftMain2.Visible = blnVisible     ' ラベル表示設定
+        lblTopRightMain2.Visible = blnVisible    ' ラベル表示設定
+        lblUnderLeftMain2.Visible = blnVisible   ' ラベル表示設定
+        lblUnderRightMain2.Visible = blnVisible  ' ラベル表示設定
+        lblTopLeftFront2.Visible = blnVisible    ' ラベル表示設定
+        lblTopRightFront2.Visible = blnVisible   ' ラベル表示設定
+        lblUnderLeftFront2.Visible = blnVisible  ' ラベル表示設定
+        lblUnderRightFront2.Visible = blnVisible ' ラベル表示設定
+        lblTopLeftLeft2.Visible = blnVisible     ' ラベル表示設定
+        lblTopRightLeft2.Visible = blnVisible    ' ラベル表示設定
+        lblUnderLeftLeft2.Visible = blnVisible   ' ラベル表示設定
+        lblUnderRightLeft2.Visible = blnVisible  ' ラベル表示設定
+        lblTopLeftRight2.Visible = blnVisible    ' ラベル表示設定
+        lblTopRightRight2.Visible = blnVisible   ' ラベル表示設定
+        lblUnderLeftRight2.Visible = blnVisible  ' ラベル表示設定
+        lblUnderRightRight2.Visible = blnVisible ' ラベル表示設定
+        lblTopLeftTop2.Visible = blnVisible      ' ラベル表示設定
+        lblTopRightTop2.Visible = blnVisible     ' ラベル表示設定
+        lblUnderLeftTop2.Visible = blnVisible    ' ラベル表示設定
+        lblUnderRightTop2.Visible = blnVisible   ' ラベル表示設定
+        lblTopLeftUnder2.Visible = blnVisible    ' ラベル表示設定
+        lblTopRightUnder2.Visible = blnVisible   ' ラベル表示設定
+        lblUnderLeftUnder2.Visible = blnVisible  ' ラベル表示設定
+        lblUnderRightUnder2.Visible = blnVisible ' ラベル表示設定
+        lblTopLeftBack2.Visible = blnVisible     ' ラベル表示設定
+        lblTopRightBack2.Visible = blnVisible    ' ラベル表示設定
+        lblUnderLeftBack2.Visible = blnVisible   ' ラベル表示設定
+        lblUnderRightBack2.Visible = blnVisible  ' ラベル表示設定
     End Sub
 
 #End Region
@@ -240,7 +240,7 @@ Partial Public Class frmMain
         Dim cols(5) As Integer                                          ' 色を格納する配列
         Dim x As Integer                                                ' カウンタ
         Dim y As Integer                                                ' カウンタ
-        Dim z As Boolean = True                                         ' 色重複なしフラグ
+        Dim blnUnique As Boolean = True                                 ' 色重複なしフラグ
         Try
             FileOpen(intfile, "cubecolor.ini", OpenMode.Input)          ' ファイルを開く
             For x = 0 To 5                                              ' ファイルから読み込み
@@ -251,12 +251,12 @@ Partial Public Class frmMain
             ' once.
             For x = 0 To 4                                              ' 色の重複を調べる
                 For y = x + 1 To 5
-                    If cols(x) = cols(y) Then z = False
+                    If cols(x) = cols(y) Then blnUnique = False
                 Next
             Next
             ' Colours are applied only when all six differ. A single duplicate rejects the whole
             ' file.
-            If z = True Then                                            ' 色のとりうる状態なら順次色設定
+            If blnUnique = True Then                                    ' 色のとりうる状態なら順次色設定
                 ' FromArgb takes the alpha from the top byte, so values saved with ToArgb come
                 ' back unchanged.
                 gcolWhite = Color.FromArgb(cols(0))
