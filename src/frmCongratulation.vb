@@ -22,8 +22,8 @@ Public Class frmCongratulation
         '順位が10位以内の時
         If gintRank < 10 Then
             '新記録用フォームを表示
-            Dim frmNewRecord As New frmNewRecord
-            frmNewRecord.ShowDialog()
+            Dim objfrmNewRecord As New frmNewRecord
+            objfrmNewRecord.ShowDialog()
         End If
 
         '分を現在のクリアタイムから削除し、分に保存
@@ -61,8 +61,8 @@ Public Class frmCongratulation
     End Sub
 
     Private Sub btnHighScore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHighScore.Click
-        Dim frmHighScore As New frmHighScore
-        frmHighScore.ShowDialog()
+        Dim objfrmHighScore As New frmHighScore
+        objfrmHighScore.ShowDialog()
     End Sub
 
     '新記録判定関数
